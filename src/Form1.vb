@@ -354,7 +354,7 @@ Public Class Form1
 
         End If
         If TextBox1.Text = "83" Then
-            TextBox2.Text = "133.56"
+            TextBox2.Text = "133.57"
 
         End If
         If TextBox1.Text = "84" Then
