@@ -11,11 +11,11 @@ Public Class Form1
     ''' those characters. "5" matches, but " 5", "05", "5.0" and "5 " do not. TextBox1 is Multiline,
     ''' so pressing Enter adds a line break to the text and then no entry matches. The blocks are
     ''' separate If statements, not ElseIf, so every block runs on each click and the last matching
-    ''' one sets the result. TextBox2 is written only on a match and is never cleared here. Text
-    ''' that matches no entry (empty input, decimals other than 0.9, negatives, values above 400)
-    ''' leaves the previous result on screen.
+    ''' one sets the result. TextBox2 is cleared first, so text that matches no entry (empty
+    ''' input, decimals other than 0.9, negatives, values above 400) leaves it empty.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        TextBox2.Text = ""
         ' The only entry that is not a whole number. Any other decimal input finds no match.
         If TextBox1.Text = "0.9" Then
             TextBox2.Text = "1.448"
@@ -1740,7 +1740,7 @@ Public Class Form1
         ' 0 when there is none, so empty or non-numeric text never gets the message. Val accepts
         ' only a period as the decimal separator and strips spaces, so "400.5" and "4 01" both
         ' count as above 400. For such input no entry matches, so the message appears while
-        ' TextBox2 still holds the previous result. The limit of 400 must stay equal to the last
+        ' TextBox2 is empty. The limit of 400 must stay equal to the last
         ' table entry and to the text of Label1.
         If Val(TextBox1.Text) > 400 Then
             MsgBox("This software only converts up to the maximum miles of 400 ")

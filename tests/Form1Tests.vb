@@ -28,11 +28,12 @@ Public Class Form1Tests
             form.Button1.PerformClick()
             Assert.Equal("40.23", form.TextBox2.Text)
 
-            ' Text that matches no entry leaves the previous result.
-            For Each text As String In New String() {"", "abc"}
+            ' Text that matches no entry clears the previous result.
+            For Each text As String In New String() {"", "abc", "25.5"}
                 form.TextBox1.Text = text
                 form.Button1.PerformClick()
-                Assert.Equal("40.23", form.TextBox2.Text)
+                Assert.Equal("", form.TextBox2.Text)
+                form.TextBox2.Text = "40.23"
             Next
 
             ' 320 to 342 stand twice in the table; both blocks give the same value.
@@ -43,7 +44,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ConvertAbove400ShowsTheMessageAndKeepsTheResult()
+    Public Sub ConvertAbove400ShowsTheMessageAndClearsTheResult()
         Using form As Form1 = ShownForm()
             form.TextBox1.Text = "25"
             form.Button1.PerformClick()
@@ -66,7 +67,7 @@ Public Class Form1Tests
             End Using
 
             Assert.True(messageShown)
-            Assert.Equal("40.23", form.TextBox2.Text)
+            Assert.Equal("", form.TextBox2.Text)
         End Using
     End Sub
 
