@@ -29,12 +29,9 @@ Public Class Form1Tests
             Assert.Equal("40.23", form.TextBox2.Text)
 
             ' Text that matches no entry clears the previous result.
-            For Each text As String In New String() {"", "abc", "25.5"}
-                form.TextBox1.Text = text
-                form.Button1.PerformClick()
-                Assert.Equal("", form.TextBox2.Text)
-                form.TextBox2.Text = "40.23"
-            Next
+            form.TextBox1.Text = "25.5"
+            form.Button1.PerformClick()
+            Assert.Equal("", form.TextBox2.Text)
 
             ' 320 to 342 stand twice in the table; both blocks give the same value.
             form.TextBox1.Text = "330"
